@@ -12,17 +12,17 @@ Imports System.Data.OleDb
 Partial Module CodeAlg
 
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10ТекстСообщения0 As PropertysForm.runT
+    Public Property Окно10ТекстСообщения0 As New PropertysForm.runT
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10КнопкаВыбратьВсех0 As PropertysForm.runB
+    Public Property Окно10КнопкаВыбратьВсех0 As New PropertysForm.runB
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10КнопкаОтправить0 As PropertysForm.runB
+    Public Property Окно10КнопкаОтправить0 As New PropertysForm.runB
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10КнопкаФайл0 As PropertysForm.runB
+    Public Property Окно10КнопкаФайл0 As New PropertysForm.runB
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10КнопкаОбзор0 As PropertysForm.runB
+    Public Property Окно10КнопкаОбзор0 As New PropertysForm.runB
     'Property переменная для доступа к объекту s на форме Окно1
-    Public Property Окно10ПунктОтключить0 As PropertysForm.runMMs
+    Public Property Окно10ПунктОтключить0 As New PropertysForm.runMMs
     'Обработчик события Окно10ТекстСообщения_Keydown () для объекта Окно10ТекстСообщения на форме Окно1
     Public Sub Окно10ТекстСообщения0_Keydown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
         ' Every handler here returns at once while RunProj.isINITIALIZATED is true, so events

@@ -2,11 +2,27 @@ Imports Microsoft.Win32
 
 Partial Module CodeAlg
 
-    Public WithEvents Окно10Окно10 As runF
+    Public WithEvents Окно10Окно10 As New runF
 
-    Public WithEvents Окно10КлиентСервер10 As runCS
+    Public WithEvents Окно10КлиентСервер10 As New runCS
 
-    Public WithEvents _Полезные_объекты0_Полезные_объекты0 As runF
+    Public WithEvents _Полезные_объекты0_Полезные_объекты0 As New runF
+
+    Public Окно10Большой_список10 As New runLB
+
+    Public Окно10ТекстФайл0 As New PropertysForm.runT
+
+    Public Окно10Всплывающее_меню10 As New runCM
+
+    Public Окно10Окно_открытия10 As New runOD
+
+    Public Окно10ПамятьМужчины0, Окно10ПамятьЖенщины0, Окно10ПамятьИмяКл0, Окно10ПамятьПол0, Окно10ПамятьИмяКл20,
+        Окно10ПамятьIp0 As New runM
+
+    Public _Полезные_объекты0_Экран0, _Полезные_объекты0_Файлы_и_папки0, _Полезные_объекты0_Прерывания0,
+        _Полезные_объекты0_Система0, _Полезные_объекты0_Реестр0, _Полезные_объекты0_Вызвать_событие0,
+        _Полезные_объекты0_Текст0, _Полезные_объекты0_Показать_сообщение0, _Полезные_объекты0_Дата0,
+        _Полезные_объекты0_Расширенные_возможности0 As New runP
 
     Sub Окно10Окно10_DisposedEnd(ByVal sender As Object, ByVal e As System.EventArgs)
         If DaOrNet(Окно10Окно10.Props.MainForm) Then
