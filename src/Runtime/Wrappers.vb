@@ -58,7 +58,7 @@ Namespace PropertysForm
             End Get
         End Property
 
-        Public Sub Load()
+        Public Shadows Sub Load()
             MyObj.Load()
         End Sub
 
