@@ -1,6 +1,3 @@
-Imports Xunit.Abstractions
-Imports Xunit.Sdk
-
 ''' <summary>The program, started once for all the tests by its own entry point, on a window thread of its own.</summary>
 Public Class StartedProgram
 
