@@ -10,7 +10,7 @@ Partial Module CodeAlg
 
     Public Окно10Большой_список10 As New runLB
 
-    Public Окно10ТекстФайл0 As New PropertysForm.runT
+    Public Окно10ТекстФайл0 As New runT
 
     Public Окно10Всплывающее_меню10 As New runCM
 
