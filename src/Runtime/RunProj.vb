@@ -47,7 +47,7 @@ Public Module Runtime
     End Function
 
     ''' <summary>Like perevesti: with one language every form of the word is the word itself.</summary>
-    Public Function trans(text As String, ParamArray forms() As Boolean) As String
+    Public Function trans(text As String, ParamArray choices() As Boolean) As String
         Return text
     End Function
 
