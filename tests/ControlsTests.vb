@@ -111,7 +111,7 @@ Partial Public Class ChatServerTests
                          Dim list = Окно10Большой_список10
                          Dim where = list.PointToScreen(New Point(5, 5))
                          Dim rightClick = Message.Create(list.Handle, WM_CONTEXTMENU, list.Handle, New IntPtr(where.Y << 16 Or where.X))
-                         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {rightClick})
+                         Raise(list, "WndProc", rightClick)
                          Assert.True(list.ContextMenuStrip.Visible)
                          Assert.Contains(Окно10ПунктОтключить0, list.ContextMenuStrip.Items.Cast(Of ToolStripItem)())
                          list.ContextMenuStrip.Close()

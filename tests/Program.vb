@@ -37,9 +37,9 @@ Public Module TheProgram
         Return OnWindow(Function() Окно10Большой_список10.Items.Cast(Of String)().ToArray())
     End Function
 
-    ''' <summary>Raises an event of the control as the control itself does, through its protected On... method.</summary>
-    Public Sub Raise(control As Control, onEvent As String, e As EventArgs)
-        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    ''' <summary>Calls a protected method of the control, as the control itself does on an event or a window message.</summary>
+    Public Sub Raise(control As Control, method As String, argument As Object)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {argument})
     End Sub
 
 End Module
