@@ -15,9 +15,13 @@ Partial Public Class ChatServerTests
 
     <Fact>
     Public Sub TheInfoCommandAnswersTheAskerWithGenderAndIp()
-        Using vasya As New TestClient("Вася"), petya As New TestClient("Петя")
+        Using vasya As New TestClient("Вася"), petya As New TestClient("Петя"), asya As New TestClient("Ася")
             vasya.Send("~~Пол ~~ Вася ~~ М")
             WaitFor(Function() MemoryValue(Окно10ПамятьМужчины0).Contains("Вася,"))
+            asya.Send("~~Пол ~~ Ася ~~ Ж")
+            WaitFor(Function() MemoryValue(Окно10ПамятьЖенщины0).Contains("Ася,"))
+            petya.Send("~~ДайИнформациюОб ~~ Ася ~~ Петя")
+            Assert.Equal("~~ИнформацияОб ~~ Информация о ""Ася""" & vbCrLf & "Пол: Женский" & vbCrLf & "Ip: 127.0.0.1", petya.Receive().Text)
             petya.Send("~~ДайИнформациюОб ~~ Вася ~~ Петя")
             Assert.Equal("~~ИнформацияОб ~~ Информация о ""Вася""" & vbCrLf & "Пол: Мужской" & vbCrLf & "Ip: 127.0.0.1", petya.Receive().Text)
             petya.Send("~~ДайИнформациюОб ~~ Незнакомка ~~ Петя")
