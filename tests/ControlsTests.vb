@@ -1,10 +1,7 @@
 Partial Public Class ChatServerTests
 
     Private Sub SelectClients(ParamArray names() As String)
-        Окно10Большой_список10.ClearSelected()
-        For Each name In names
-            Окно10Большой_список10.SetSelected(Окно10Большой_список10.Items.IndexOf(name), True)
-        Next
+        Окно10Большой_список10.Props.SelectedItems = ListToString(names)
     End Sub
 
     <Fact>
