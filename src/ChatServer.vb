@@ -34,7 +34,7 @@ Partial Module CodeAlg
         Dim PropertysSobyt1 As New PropertysForm.PropertysSobyt(Окно10ТекстСообщения0.MyObj, e, _
         Nothing, "Нажатие вниз кнопки")
         ' Если  НАЖАТАЯ КЛАВИША = enter  
-        If returnBoolean(UCase(PropertysSobyt1.ParamyUp(MyZnak & "НАЖАТАЯ КЛАВИША")) = UCase("enter")) Then
+        If UCase(PropertysSobyt1.ParamyUp(MyZnak & "НАЖАТАЯ КЛАВИША")) = UCase("enter") Then
 
             'событие Клик
             Окно10КнопкаОтправить0_Click(Окно10КнопкаОтправить0, Nothing)
@@ -92,7 +92,7 @@ Partial Module CodeAlg
         Nothing, "Клик")
         RunProj.GetObjFromUniqName("Окно1.Окно открытия1").Props().Showdialog()
         ' Если  UCase(Окно1.Окно открытия1.Wascancel) = UCase("Нет")  
-        If returnBoolean(UCase(RunProj.GetObjFromUniqName("Окно1.Окно открытия1").Props.Wascancel) = UCase("Нет")) Then
+        If UCase(RunProj.GetObjFromUniqName("Окно1.Окно открытия1").Props.Wascancel) = UCase("Нет") Then
 
             ' The path is copied only when Wascancel equals "Нет", compared case-insensitively;
             ' after a cancel, ТекстФайл keeps its previous path.

@@ -6,17 +6,17 @@ Partial Module CodeAlg
 
 '- пришла команда
 
-If returnBoolean(UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 1)) = UCase("~~Пол")) Then
-	If returnBoolean(UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 3)) = UCase("М")) Then
+If UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 1)) = UCase("~~Пол") Then
+	If UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 3)) = UCase("М") Then
 		RunProj.GetObjFromUniqName("Окно1.ПамятьМужчины").Props.Value = RunProj.GetObjFromUniqName("Окно1.ПамятьМужчины").Props.Value & RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 2) & ","
 	Else
 		RunProj.GetObjFromUniqName("Окно1.ПамятьЖенщины").Props.Value = RunProj.GetObjFromUniqName("Окно1.ПамятьЖенщины").Props.Value & RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 2) & ","
 	End If
 End If
 
-If returnBoolean(UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 1)) = UCase("~~ДайИнформациюОб")) Then
+If UCase(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 1)) = UCase("~~ДайИнформациюОб") Then
   RunProj.GetObjFromUniqName("Окно1.ПамятьИмяКл").Props.Value = RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Split(RunProj.GetObjFromUniqName("Окно1.КлиентСервер1").Props.Receivedcommand, " ~~ ", 2)
-  If returnBoolean(RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Indexofignorecase("," & RunProj.GetObjFromUniqName("Окно1.ПамятьМужчины").Props.Value, "," & RunProj.GetObjFromUniqName("Окно1.ПамятьИмяКл").Props.Value & ",", 1) <> 0) Then
+  If RunProj.GetObjFromUniqName("_Полезные объекты._Текст").Props.Indexofignorecase("," & RunProj.GetObjFromUniqName("Окно1.ПамятьМужчины").Props.Value, "," & RunProj.GetObjFromUniqName("Окно1.ПамятьИмяКл").Props.Value & ",", 1) <> 0 Then
 	RunProj.GetObjFromUniqName("Окно1.ПамятьПол").Props.Value = "Мужской"
   Else
 	RunProj.GetObjFromUniqName("Окно1.ПамятьПол").Props.Value = "Женский"

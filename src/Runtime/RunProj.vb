@@ -56,10 +56,6 @@ Public Module Runtime
         Return UCase(value) = UCase("Да")
     End Function
 
-    Public Function returnBoolean(condition As Object) As Boolean
-        Return CBool(condition)
-    End Function
-
     ''' <summary>Leaves the array one element longer, keeping its items; Nothing becomes one element. The two numbers change nothing here.</summary>
     Public Sub ReDims(Of T)(ByRef items As T(), first As Integer, second As Integer)
         ReDim Preserve items(If(items Is Nothing, 0, items.Length))
