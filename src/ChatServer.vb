@@ -1,12 +1,4 @@
-Imports VB = Microsoft.VisualBasic
 Imports System.Windows.Forms
-Imports System.Data.SqlClient
-Imports System.Net.WebRequestMethods
-Imports System.Data.Odbc
-Imports Microsoft.Win32
-Imports System.Drawing.Printing
-Imports System.Media.SoundPlayer
-Imports System.Data.OleDb
 
 
 Partial Module CodeAlg

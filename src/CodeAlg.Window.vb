@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 Partial Module CodeAlg
 
     Public WithEvents Окно10Окно10 As New runF
