@@ -143,7 +143,7 @@ Public Structure MySplitStruct
     ''' </summary>
     Public Sub New(texts As String)
         ReDim splity(0)
-        splity(0) = CStr(0)
+        splity(0) = "0"
         ReDim texty(0)
         texty(0) = texts
         ReDim indexy(0)
