@@ -44,11 +44,11 @@ Public Module TheProgram
 
 End Module
 
-''' <summary>A chat client on 127.0.0.1:8080 speaking the server's protocol.</summary>
+''' <summary>A chat client on 127.0.0.1, at the server's RemotePort, speaking the server's protocol.</summary>
 Public Class TestClient
     Implements IDisposable
 
-    Private ReadOnly connection As New TcpClient("127.0.0.1", 8080) With {.ReceiveTimeout = 10000}
+    Private ReadOnly connection As New TcpClient("127.0.0.1", CInt(Окно10КлиентСервер10.Props.RemotePort)) With {.ReceiveTimeout = 10000}
     Private ReadOnly writer As New BinaryWriter(connection.GetStream())
     Private ReadOnly reader As New BinaryReader(connection.GetStream())
 
